@@ -28,8 +28,8 @@ Public Class bannerdashboard
         End Using
         ' These show the launcher pages written by Button2 and Button3, not the banner pages
         ' written above.
-        Me.Copybanlink.Text = floc.Text & "\" & obanner.Text & "Button.html"
-        Me.copywslink.Text = floc.Text & "\" & dbanner.Text & "Button.html"
+        Me.Copybanlink.Text = floc.Text & "\" & obanner.Text & "button.html"
+        Me.copywslink.Text = floc.Text & "\" & dbanner.Text & "button.html"
     End Sub
 
     Private Sub Bannerdashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
