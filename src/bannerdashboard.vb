@@ -5,7 +5,7 @@
 Public Class bannerdashboard
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, Copybanlink.TextChanged, copywslink.TextChanged
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim bannercontent(0) As String
         Dim clickbannercontent(0) As String
         Dim name1 As String = floc.Text
