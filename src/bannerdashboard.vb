@@ -16,12 +16,12 @@ Public Class bannerdashboard
 
         ' Overwrites floc\obanner.html. With the defaults that is
         ' g:\data\leadership\banner\banner.html.
-        Using writerklick As New IO.StreamWriter(name1 & Convert.ToString("\" & obanner.Text & ".html"))
+        Using writerklick As New IO.StreamWriter(name1 & "\" & obanner.Text & ".html")
             For Each line1 As String In bannercontent
                 writerklick.WriteLine(line1)
             Next
         End Using
-        Using writerklick As New IO.StreamWriter(name1 & Convert.ToString("\" & dbanner.Text & ".html"))
+        Using writerklick As New IO.StreamWriter(name1 & "\" & dbanner.Text & ".html")
             For Each line As String In clickbannercontent
                 writerklick.WriteLine(line)
             Next
@@ -71,7 +71,7 @@ Public Class bannerdashboard
 
         ' This name must match the link in Copybanlink. The file must sit beside the banner page,
         ' since window.open uses a relative path.
-        Using writerklick2 As New IO.StreamWriter(name1 & Convert.ToString("\" & obanner.Text & "button.html"))
+        Using writerklick2 As New IO.StreamWriter(name1 & "\" & obanner.Text & "button.html")
 
 
             For Each line2 As String In clickbuttoncontent
@@ -108,7 +108,7 @@ Public Class bannerdashboard
             </html>"
 
 
-        Using writerklick2 As New IO.StreamWriter(name1 & Convert.ToString("\" & dbanner.Text & "button.html"))
+        Using writerklick2 As New IO.StreamWriter(name1 & "\" & dbanner.Text & "button.html")
 
             For Each line2 As String In clickbuttoncontent
                 writerklick2.WriteLine(line2)
