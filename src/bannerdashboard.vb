@@ -8,7 +8,6 @@ Public Class bannerdashboard
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim bannercontent(0) As String
         Dim clickbannercontent(0) As String
-        Dim name1 As String = floc.Text
         bannercontent(0) = "<marquee behavior='scroll' direction='left' scrollamount='" & fspeed.Text & "' BGCOLOR='" & bgcolor.Text & "'><h1 style='font-size:" & fsize.Text & "px;color:" & fcolor.Text & ";font-family:" & ftype.Text & ";'><img src='" & limage.Text & "' style='width:100px;height:100px;' > " & bnote.Text & " <img src='" & timage.Text & "' style='width:100px;height:100px;' ></h1></marquee>"
         ' The desktop banner uses a fixed 30px font and no images, and links the message to
         ' imlink.
@@ -16,12 +15,12 @@ Public Class bannerdashboard
 
         ' Overwrites floc\obanner.html. With the defaults that is
         ' g:\data\leadership\banner\banner.html.
-        Using writerklick As New IO.StreamWriter(name1 & "\" & obanner.Text & ".html")
+        Using writerklick As New IO.StreamWriter(floc.Text & "\" & obanner.Text & ".html")
             For Each line1 As String In bannercontent
                 writerklick.WriteLine(line1)
             Next
         End Using
-        Using writerklick As New IO.StreamWriter(name1 & "\" & dbanner.Text & ".html")
+        Using writerklick As New IO.StreamWriter(floc.Text & "\" & dbanner.Text & ".html")
             For Each line As String In clickbannercontent
                 writerklick.WriteLine(line)
             Next
@@ -43,7 +42,6 @@ Public Class bannerdashboard
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         Dim clickbuttoncontent(0) As String
-        Dim name1 As String = floc.Text
 
         ' Label16 and Label17 are hidden and hold the quoted values "refresh" and
         ' "text/javascript". The refresh reloads this page every obrate seconds, and reopening the
@@ -71,7 +69,7 @@ Public Class bannerdashboard
 
         ' This name must match the link in Copybanlink. The file must sit beside the banner page,
         ' since window.open uses a relative path.
-        Using writerklick2 As New IO.StreamWriter(name1 & "\" & obanner.Text & "button.html")
+        Using writerklick2 As New IO.StreamWriter(floc.Text & "\" & obanner.Text & "button.html")
 
 
             For Each line2 As String In clickbuttoncontent
@@ -84,7 +82,6 @@ Public Class bannerdashboard
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim clickbuttoncontent(0) As String
-        Dim name1 As String = floc.Text
 
         ' Same launcher as Button2, but it uses wbrate and opens dbanner in a 300x25 window.
         clickbuttoncontent(0) = "<html>
@@ -108,7 +105,7 @@ Public Class bannerdashboard
             </html>"
 
 
-        Using writerklick2 As New IO.StreamWriter(name1 & "\" & dbanner.Text & "button.html")
+        Using writerklick2 As New IO.StreamWriter(floc.Text & "\" & dbanner.Text & "button.html")
 
             For Each line2 As String In clickbuttoncontent
                 writerklick2.WriteLine(line2)
